@@ -1,0 +1,1 @@
+CREATE TABLE _columnas (tabla text, columna text);
